@@ -849,11 +849,11 @@ Module Form1_functions
                     'first the special case in japanese it goes shi + ba = shiba so you still read it shi normally
                     ' september case i have to scroll after getting shi if there are any other letters going with the shi
                     ' so if not then it is ok to add the sho,shu,sha charcaters shiba for example will pass through cases sho,shu and sha and nothing and go
-                    If i < a.Length - 1 Then v = 1
-                    ' The lookahead character is consumed here, so the loop does not visit it
-                    ' again. For "しゃ", i moves from 0 to 1, "sha" is appended and Next goes to 2.
-                    ' When し is the last character v is 0, so a(i) is し itself and falls to Case
-                    ' Else.
+                    If i < a.Length - 1 And g = 2 Then v = 1
+                    ' In romaji mode the lookahead character is consumed here, so the loop does not
+                    ' visit it again. For "しゃ", i moves from 0 to 1, "sha" is appended and Next goes
+                    ' to 2. When し is the last character, or in a kana mode, v is 0, so a(i) is し
+                    ' itself and falls to Case Else; a small kana after it is written on its own pass.
                     i = i + v ' i skip adding the i because the character after the 'i' will change its sound
                     Select Case a(i)
                         Case "ょ", "ョ"
@@ -886,7 +886,7 @@ Module Form1_functions
                     'first the special case in japanese it goes chi + chan = chichan so you still read it chi normally
                     ' september case i have to scroll after getting chi if there are any other letters going with the chi
                     ' so if not then it is ok to add the cho,chu,cha characters
-                    If i < a.Length - 1 Then v = 1
+                    If i < a.Length - 1 And g = 2 Then v = 1
                     ' Same consume-and-restore pattern as し. "ちゃ" becomes "cha", and "ちか" becomes
                     ' "chi" + "ka".
                     i = i + v
@@ -934,7 +934,7 @@ Module Form1_functions
                             returnedchange(y, "っ"c, "ッ"c, "k", g)
                         Case "が", "ぎ", "ぐ", "げ", "ご", "ガ", "ギ", "グ", "ゲ", "ゴ"
                             returnedchange(y, "っ"c, "ッ"c, "g", g)
-                        Case "ざ", "ず", "ぜ", "ぞ", "ザ", "ゼ", "ゾ"
+                        Case "ざ", "ず", "ぜ", "ぞ", "ザ", "ズ", "ゼ", "ゾ"
                             returnedchange(y, "っ"c, "ッ"c, "z", g)
                         Case "じ", "ジ"
                             returnedchange(y, "っ"c, "ッ"c, "j", g)
@@ -1135,7 +1135,7 @@ Module Form1_functions
                 Case "ざ", "ザ"
                     returnedchange(y, "ざ"c, "ザ"c, "za", g)
                 Case "じ", "ジ"
-                    If i < a.Length - 1 Then v = 1
+                    If i < a.Length - 1 And g = 2 Then v = 1
                     ' Same consume-and-restore pattern as し. "じゃ" becomes "ja" and the small kana
                     ' is skipped. "じか" restores i and gives "ji" + "ka".
                     i = i + v

@@ -2,8 +2,9 @@ Imports System.Reflection
 
 Public NotInheritable Class SplashScreen1
     Dim i As Integer = 0
-    Private Sub SplashScreen1_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        ' Runs on any disposal of the splash, so the main window opens either way.
+    Private Sub SplashScreen1_HandleDestroyed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleDestroyed
+        ' Runs on any disposal of the splash, so the main window opens either way, while the splash's
+        ' window still stands, so that the application takes Form1 as its main form.
         Form1.Show()
     End Sub
 
