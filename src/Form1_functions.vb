@@ -1136,8 +1136,8 @@ Module Form1_functions
                     returnedchange(y, "ざ"c, "ザ"c, "za", g)
                 Case "じ", "ジ"
                     If i < a.Length - 1 And g = 2 Then v = 1
-                    ' Same consume-and-restore pattern as し. "じゃ" becomes "ja" and the small kana
-                    ' is skipped. "じか" restores i and gives "ji" + "ka".
+                    ' Same consume-and-restore pattern as し. In romaji mode "じゃ" becomes "ja" and
+                    ' the small kana is skipped. "じか" restores i and gives "ji" + "ka".
                     i = i + v
                     'the algorithm here depends on the possibilty of 'zu' being replaced by 'ji'
                     Select Case a(i)
