@@ -1246,7 +1246,7 @@ Module Form1_functions
                 Case Else
                     ' Kanji, Latin letters, spaces and digits are copied unchanged in all three
                     ' modes.
-                    y = y & CStr(jp) 'leave other characters unchnged
+                    y = y & jp 'leave other characters unchnged
             End Select
         Next
         Return y
