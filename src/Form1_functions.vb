@@ -1279,14 +1279,13 @@ Module Form1_functions
 
 
     ''' <summary>
-    ''' Returns the opposite of booleanValue: the integer 0 converts to False and 1 to True. For
-    ''' example, True gives 0, which is False.
+    ''' Returns the opposite of booleanValue: True gives False and False gives True.
     ''' </summary>
     Function TrueFalseSWITCH(ByVal booleanValue As Boolean) As Boolean
         If booleanValue = True Then
-            Return 0
+            Return False
         Else
-            Return 1
+            Return True
         End If
 
     End Function
